@@ -49,8 +49,6 @@ Public Class B2D
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
-        ' Setting Text here raises TextChanged again, which then converts "0".
-        If TextBox1.Text = "" Then : TextBox1.Text = "0" : End If
         If ComboBox1.SelectedIndex = 0 Then
             If ComboBox2.SelectedIndex = 0 Then
                 'DEC 2 DEC
@@ -98,8 +96,8 @@ Public Class B2D
 
     Private Sub TextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress, TextBox1.KeyPress, ComboBox1.KeyPress, Button4.KeyPress, ComboBox2.KeyPress, Button3.KeyPress, Button2.KeyPress, TextBox2.KeyPress
         ' TextBox1 is read-only, so all typing goes through this handler. The lone "0" placeholder
-        ' is cleared so the first digit replaces it.
-        If TextBox1.Text = "0" Then : TextBox1.Text = "" : End If
+        ' is cleared so the first digit replaces it; in binary it stays, as the first bit.
+        If TextBox1.Text = "0" And bin = False Then : TextBox1.Text = "" : End If
         If e.KeyChar = "1" Then
             TextBox1.Text &= "1"
         ElseIf e.KeyChar = "0" Then

@@ -271,6 +271,10 @@ Partial Public Class calculator
     ''' </summary>
     Private Sub dosrt()
         Root.ShowDialog()
+        If My.Settings.RtCancel = True Then
+            My.Settings.RtCancel = False
+            Exit Sub
+        End If
         ' Math.Pow with a negative base and a fractional exponent returns NaN. Each possible
         ' source is therefore checked before any value changes.
         If Val(TextBox1.Text) < 0 And My.Settings.lbl1 = True Then

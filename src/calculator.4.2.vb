@@ -1,12 +1,12 @@
 Partial Public Class calculator
     Inherits System.Windows.Forms.Form
 
-    Private Sub ClearLogToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearLogToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearToolStripMenuItem2.Click
         TextBox4.Text = ""
         saved = True
     End Sub
 
-    Private Sub OpenLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenNewToolStripMenuItem.Click
         OpenFileDialog1.ShowDialog()
     End Sub
 
@@ -19,13 +19,13 @@ Partial Public Class calculator
             TextBox4.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
             log = TextBox4.Text
             saved = True
-            addentry()
+            addentry(OpenFileDialog1.FileName)
         Catch ex As Exception
             ' The full exception text, including the stack trace, is shown to the user.
             MsgBox(vbNewLine + ex.ToString + vbNewLine + "Please send that code to support@mail.example" + vbNewLine + "Thank you.", MsgBoxStyle.Critical)
         End Try
     End Sub
-    Private Sub SaveLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         SaveFileDialog1.ShowDialog()
     End Sub
 
@@ -60,7 +60,7 @@ Partial Public Class calculator
         End
     End Sub
 
-    Private Sub HelpToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem2.Click
+    Private Sub HelpToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem2.Click, ToolStripButton5.Click
         Help.ShowDialog()
     End Sub
     ''' <summary>

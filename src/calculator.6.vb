@@ -162,20 +162,8 @@ Partial Public Class calculator
     Private Sub calculator_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The language setting must match exactly. Any other value leaves whatever label text the
         ' form already has, so the rest of the load runs with untranslated labels.
-        If My.Settings.Language = "Norsk" Then
-            Call Norsk()
-        ElseIf My.Settings.Language = "English" Then
-            Call English()
-        ElseIf My.Settings.Language = "French" Then
-            Call French()
-        End If
-        ' Empty recent-file slots keep their placeholder text. Only slots with a stored path show
-        ' it.
-        If Not My.Settings.rc1 = "" Then EmptyToolStripMenuItem.Text = My.Settings.rc1
-        If Not My.Settings.rc2 = "" Then EmptyToolStripMenuItem1.Text = My.Settings.rc2
-        If Not My.Settings.rc3 = "" Then EmptyToolStripMenuItem2.Text = My.Settings.rc3
-        If Not My.Settings.rc4 = "" Then EmptyToolStripMenuItem3.Text = My.Settings.rc4
-        If Not My.Settings.rc5 = "" Then EmptyToolStripMenuItem4.Text = My.Settings.rc5
+        Call Language_Tick(sender, e)
+        Call showrecent()
         ' The operand state lives in My.Settings. It is reset on every start so a session always
         ' begins by editing the first operand, with both values zero, no pending result, and the
         ' second operand inactive.
@@ -213,7 +201,7 @@ Partial Public Class calculator
                 ' an empty one.
                 Call shlog()
                 log = TextBox4.Text
-                Call addentry()
+                Call addentry(Opn)
             Catch ex As Exception
                 MsgBox("Invalid log file" & vbCrLf & ex.ToString & vbCrLf & "Please send that code to " & "author@mail.example" & vbCrLf & "Thank you.", MsgBoxStyle.Critical)
             End Try
@@ -300,7 +288,7 @@ Partial Public Class calculator
             End If
         End If
     End Sub
-    Private Sub DeleteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteToolStripMenuItem1.Click
         Call del()
     End Sub
     ''' <summary>
@@ -395,7 +383,7 @@ Partial Public Class calculator
             End If
         End If
     End Sub
-    Private Sub CopyAllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyAllToolStripMenuItem.Click
+    Private Sub CopyAllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyAllToolStripMenuItem.Click, CopyAllToolStripMenuItem1.Click
         Clipboard.Clear()
         Clipboard.SetText(TextBox4.Text)
     End Sub
@@ -408,25 +396,25 @@ Partial Public Class calculator
             Height = 570
         End If
     End Sub
-    Private Sub OptionsToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub OptionsToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click
         Options.ShowDialog()
     End Sub
-    Private Sub Button35_Click(sender As System.Object, e As System.EventArgs) Handles Button35.Click
+    Private Sub Button35_Click(sender As System.Object, e As System.EventArgs) Handles Button35.Click, AddToolStripMenuItem1.Click
         Var.ShowDialog()
     End Sub
-    Private Sub Button36_Click(sender As System.Object, e As System.EventArgs) Handles Button36.Click
+    Private Sub Button36_Click(sender As System.Object, e As System.EventArgs) Handles Button36.Click, DeleteSelectedToolStripMenuItem1.Click
         ListBox1.Items.Remove(ListBox1.SelectedItem)
     End Sub
-    Private Sub Button37_Click(sender As System.Object, e As System.EventArgs) Handles Button37.Click
+    Private Sub Button37_Click(sender As System.Object, e As System.EventArgs) Handles Button37.Click, ClearToolStripMenuItem4.Click
         clr()
     End Sub
-    Private Sub Button38_Click(sender As System.Object, e As System.EventArgs) Handles Button38.Click
+    Private Sub Button38_Click(sender As System.Object, e As System.EventArgs) Handles Button38.Click, AddFirstValueToolStripMenuItem1.Click
         addfrst()
     End Sub
-    Private Sub Button39_Click(sender As System.Object, e As System.EventArgs) Handles Button39.Click
+    Private Sub Button39_Click(sender As System.Object, e As System.EventArgs) Handles Button39.Click, AddSecondValueToolStripMenuItem1.Click
         addsec()
     End Sub
-    Private Sub Button40_Click(sender As System.Object, e As System.EventArgs) Handles Button40.Click
+    Private Sub Button40_Click(sender As System.Object, e As System.EventArgs) Handles Button40.Click, AddResultToolStripMenuItem1.Click
         addres()
     End Sub
     Private Sub Button41_Click(sender As System.Object, e As System.EventArgs) Handles Button41.Click
@@ -455,7 +443,7 @@ Partial Public Class calculator
             My.Settings.eq = False
         End If
     End Sub
-    Private Sub VariablesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub VariablesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowHideVariablesToolStripMenuItem.Click
         Call shvar()
     End Sub
     Private Sub shvar()
@@ -479,16 +467,108 @@ Partial Public Class calculator
         End If
     End Sub
     Private Sub addres()
-        ' An empty result is refused. A value already in the list is added again only if the user
+        Call addvar(TextBox3.Text)
+    End Sub
+    Private Sub addfrst()
+        Call addvar(TextBox1.Text)
+    End Sub
+    Private Sub addsec()
+        Call addvar(TextBox2.Text)
+    End Sub
+    ''' <summary>
+    ''' Adds a value to the variables: the result, an operand or one typed in the Var dialog.
+    ''' </summary>
+    Friend Sub addvar(ByVal value As String)
+        ' An empty value is refused. A value already in the list is added again only if the user
         ' confirms, so duplicates are allowed but never added silently.
-        If TextBox3.Text = "" Then
+        If value = "" Then
             MsgBox("No value found")
-        ElseIf ListBox1.Items.Contains(TextBox3.Text) Then
+        ElseIf ListBox1.Items.Contains(value) Then
             If MsgBox("Value already entered." & vbCrLf & "Would like to re-enter it", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ListBox1.Items.Add(TextBox3.Text)
+                ListBox1.Items.Add(value)
             End If
         Else
-            ListBox1.Items.Add(TextBox3.Text)
+            ListBox1.Items.Add(value)
         End If
+    End Sub
+    Private Sub clr()
+        ListBox1.Items.Clear()
+    End Sub
+    ''' <summary>
+    ''' Applies the routine of the current language setting, so a change made by the toolbar's
+    ''' language buttons shows without a restart.
+    ''' </summary>
+    Private Sub Language_Tick(sender As System.Object, e As System.EventArgs) Handles Language.Tick
+        If My.Settings.Language = "Norsk" Then
+            Call Norsk()
+        ElseIf My.Settings.Language = "English" Then
+            Call English()
+        ElseIf My.Settings.Language = "French" Then
+            Call French()
+        End If
+    End Sub
+    Private Sub ToolStripButton8_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton8.Click
+        My.Settings.Language = "English"
+    End Sub
+    Private Sub ToolStripButton9_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton9.Click
+        My.Settings.Language = "Norsk"
+    End Sub
+    Private Sub ToolStripButton10_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton10.Click
+        My.Settings.Language = "French"
+    End Sub
+    Private Sub showrecent()
+        ' Empty recent-file slots keep their placeholder text. Only slots with a stored path show
+        ' it.
+        If Not My.Settings.rc1 = "" Then EmptyToolStripMenuItem.Text = My.Settings.rc1
+        If Not My.Settings.rc2 = "" Then EmptyToolStripMenuItem1.Text = My.Settings.rc2
+        If Not My.Settings.rc3 = "" Then EmptyToolStripMenuItem2.Text = My.Settings.rc3
+        If Not My.Settings.rc4 = "" Then EmptyToolStripMenuItem3.Text = My.Settings.rc4
+        If Not My.Settings.rc5 = "" Then EmptyToolStripMenuItem4.Text = My.Settings.rc5
+    End Sub
+    ''' <summary>
+    ''' Puts a loaded log at the top of the recent logs. The others move down a place and the fifth
+    ''' drops off.
+    ''' </summary>
+    Private Sub addentry(ByVal file As String)
+        My.Settings.rc5 = My.Settings.rc4
+        My.Settings.rc4 = My.Settings.rc3
+        My.Settings.rc3 = My.Settings.rc2
+        My.Settings.rc2 = My.Settings.rc1
+        My.Settings.rc1 = file
+        Call showrecent()
+        My.Settings.Save()
+    End Sub
+    ''' <summary>
+    ''' A recent slot loads its file the way the open dialog does.
+    ''' </summary>
+    Private Sub EmptyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EmptyToolStripMenuItem.Click, EmptyToolStripMenuItem1.Click, EmptyToolStripMenuItem2.Click, EmptyToolStripMenuItem3.Click, EmptyToolStripMenuItem4.Click
+        OpenFileDialog1.FileName = sender.Text
+        Call OpenFileDialog1_FileOk(sender, Nothing)
+    End Sub
+    ''' <summary>
+    ''' Closing the window offers to save a log that is not saved, when the option asks for it.
+    ''' The Exit items that call End skip this.
+    ''' </summary>
+    Private Sub calculator_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If My.Settings.SaveLog = True And saved = False Then
+            If MsgBox("The log is not saved." & vbCrLf & "Would you like to save it?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                SaveFileDialog1.ShowDialog()
+            End If
+        End If
+    End Sub
+    Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
+        B2D.Show()
+    End Sub
+    ''' <summary>
+    ''' ScientificToolStripMenuItem reads "Standard" and hides the scientific groups;
+    ''' StandartToolStripMenuItem reads "Scientific" and shows them again.
+    ''' </summary>
+    Private Sub ScientificToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ScientificToolStripMenuItem.Click
+        GroupBox3.Visible = False
+        GroupBox4.Visible = False
+    End Sub
+    Private Sub StandartToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StandartToolStripMenuItem.Click
+        GroupBox3.Visible = True
+        GroupBox4.Visible = True
     End Sub
 End Class
