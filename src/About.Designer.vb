@@ -67,7 +67,7 @@ Partial Class About
         '
         Me.Label2.Location = New System.Drawing.Point(6, 19)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(123, 13)
+        Me.Label2.Size = New System.Drawing.Size(123, 16)
         Me.Label2.Text = "ZenvaVel"
         '
         'GroupBox4
@@ -82,7 +82,7 @@ Partial Class About
         '
         Me.Label3.Location = New System.Drawing.Point(6, 19)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(123, 13)
+        Me.Label3.Size = New System.Drawing.Size(123, 16)
         '
         'GroupBox5
         '
@@ -96,7 +96,7 @@ Partial Class About
         '
         Me.Label4.Location = New System.Drawing.Point(6, 19)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(264, 13)
+        Me.Label4.Size = New System.Drawing.Size(264, 16)
         Me.Label4.Text = "French and Norsk texts"
         '
         'GroupBox6

@@ -732,7 +732,7 @@ Partial Public Class calculator
         Me.sym.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.sym.Location = New System.Drawing.Point(252, 22)
         Me.sym.Name = "sym"
-        Me.sym.Size = New System.Drawing.Size(20, 13)
+        Me.sym.Size = New System.Drawing.Size(20, 16)
         '
         'TextBox2
         '

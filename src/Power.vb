@@ -5,7 +5,7 @@ Public Class Power
     ''' reads its operands.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        My.Settings.Power = Val(TextBox1.Text)
+        My.Settings.Power = Val(TextBox1.Text.Replace(",", "."))
         Close()
     End Sub
 

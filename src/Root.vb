@@ -4,7 +4,7 @@ Public Class Root
     ''' OK hands the degree of the root to dosrt through My.Settings.Root.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        My.Settings.Root = Val(TextBox1.Text)
+        My.Settings.Root = Val(TextBox1.Text.Replace(",", "."))
         Close()
     End Sub
 

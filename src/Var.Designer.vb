@@ -31,7 +31,7 @@ Partial Class Var
         '
         Me.Label1.Location = New System.Drawing.Point(12, 9)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(220, 13)
+        Me.Label1.Size = New System.Drawing.Size(220, 16)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Value:"
         '

@@ -312,6 +312,14 @@ Partial Public Class calculator
             TextBox2.Text = My.Settings.val2
         End If
     End Sub
+    ''' <summary>
+    ''' Reads an operand with Microsoft.VisualBasic's Val, with the "," that the calculator writes
+    ''' read as the decimal separator. An empty box still gives 0, and text after the number is
+    ''' still ignored.
+    ''' </summary>
+    Private Function Val(ByVal value As Object) As Double
+        Return Microsoft.VisualBasic.Val(CStr(value).Replace(",", "."))
+    End Function
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         changesign()
     End Sub

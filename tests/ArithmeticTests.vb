@@ -23,12 +23,12 @@ Public Class ArithmeticTests
     Sub ChainedOperatorsFoldThePendingOne()
         Run(Sub()
                 Dim c = Calc()
-                Click(c.Button6, c.Button13, c.Button4, c.Button15)
-                Assert.Equal("10", c.TextBox1.Text)
+                Click(c.Button2, c.Button11, c.Button5, c.Button13, c.Button1, c.Button15)
+                Assert.Equal("3,5", c.TextBox1.Text)
                 Assert.Equal("x", c.sym.Text)
                 Click(c.Button2, c.Button12, c.Button14)
-                Assert.Equal("20", c.TextBox1.Text)
-                Assert.Equal("6 + 4 = 10" & vbNewLine & "10 x 2 = 20" & vbNewLine, c.TextBox4.Text)
+                Assert.Equal("7", c.TextBox1.Text)
+                Assert.Equal("2,5 + 1 = 3,5" & vbNewLine & "3,5 x 2 = 7" & vbNewLine, c.TextBox4.Text)
             End Sub)
     End Sub
 

@@ -35,6 +35,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub SettingsOnlyReadAtTheStartKeepTheirValuesThroughASave()
+        Run(Sub()
+                Calc()
+                Dim s = ZalvaTix.My.MySettings.Default
+                s.Save()
+                s.Reload()
+                Assert.Equal("V.3.0", s.version)
+                Assert.Equal("English", s.Language)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub StartWithShellOnRegistersLogFiles()
         Run(Sub()
                 Calc(shell:=True)
