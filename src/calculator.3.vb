@@ -409,27 +409,27 @@ Partial Public Class calculator
             ' cleared.
             If My.Settings.lbl2 = True And Not TextBox2.Text = "" Then
 
-                My.Settings.val1 = Val(TextBox1.Text)
+                My.Settings.val1 = Convert.ToInt64(TextBox1.Text, 2)
 
-                My.Settings.val2 = Val(TextBox2.Text)
+                My.Settings.val2 = Convert.ToInt64(TextBox2.Text, 2)
 
                 result = CStr(My.Settings.val1)
 
                 If sym.Text = "+" Then
 
-                    TextBox1.Text = CStr(Val(My.Settings.val1 + My.Settings.val2))
+                    TextBox1.Text = Convert.ToString(CLng(My.Settings.val1 + My.Settings.val2), 2)
 
                 ElseIf sym.Text = "-" Then
 
-                    TextBox1.Text = CStr(Val(My.Settings.val1 - My.Settings.val2))
+                    TextBox1.Text = Convert.ToString(CLng(My.Settings.val1 - My.Settings.val2), 2)
 
                 ElseIf sym.Text = "x" Then
 
-                    TextBox1.Text = CStr(Val(My.Settings.val1 * My.Settings.val2))
+                    TextBox1.Text = Convert.ToString(CLng(My.Settings.val1 * My.Settings.val2), 2)
 
                 ElseIf sym.Text = "/" And Not TextBox2.Text = "0" Then
 
-                    TextBox1.Text = CStr(Val(My.Settings.val1 / My.Settings.val2))
+                    TextBox1.Text = Convert.ToString(CLng(My.Settings.val1) \ CLng(My.Settings.val2), 2)
 
                 ElseIf sym.Text = "/" And TextBox2.Text = "0" Then
 
@@ -440,7 +440,7 @@ Partial Public Class calculator
 
                 saved = False
 
-                My.Settings.val1 = Val(TextBox1.Text)
+                My.Settings.val1 = Convert.ToInt64(TextBox1.Text, 2)
                 My.Settings.val2 = 0
                 TextBox2.Text = ""
                 TextBox3.Text = ""
@@ -453,7 +453,7 @@ Partial Public Class calculator
 
                 If Not TextBox3.Text = "MATH ERROR" Then
                     TextBox1.Text = TextBox3.Text
-                    My.Settings.val1 = Val(TextBox3.Text)
+                    My.Settings.val1 = Convert.ToInt64(TextBox3.Text, 2)
                 ElseIf TextBox3.Text = "MATH ERROR" Then
                     TextBox1.Text = "0"
                     My.Settings.val1 = 0
@@ -476,8 +476,7 @@ Partial Public Class calculator
                 TextBox1.Text = "0"
             End If
 
-            ' CDbl throws InvalidCastException on text it cannot parse, where Val returns 0.
-            My.Settings.val1 = CDbl(TextBox1.Text)
+            My.Settings.val1 = Convert.ToInt64(TextBox1.Text, 2)
 
             ' Only Button1 and Button10 are switched in binary mode, matching the binary branches
             ' of the length checks.
@@ -503,8 +502,7 @@ Partial Public Class calculator
                 My.Settings.val1 = 0
                 My.Settings.val2 = 0
             Else
-                ' CDbl throws on text it cannot parse, such as an empty TextBox1.
-                My.Settings.val1 = CDbl(TextBox1.Text)
+                My.Settings.val1 = Val(TextBox1.Text)
             End If
 
             If My.Settings.eq = True Then
@@ -517,7 +515,7 @@ Partial Public Class calculator
 
                 TextBox3.Text = ""
 
-                My.Settings.val1 = Val(TextBox3.Text)
+                My.Settings.val1 = Val(TextBox1.Text)
                 My.Settings.val2 = 0
                 sym.Text = ""
 

@@ -54,10 +54,10 @@ Partial Public Class calculator
     End Sub
 
     ''' <summary>
-    ''' End stops the process at once, so form closing events do not run.
+    ''' Closing the window ends the program, after the offer to save an unsaved log.
     ''' </summary>
     Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem2.Click
-        End
+        Close()
     End Sub
 
     Private Sub HelpToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem2.Click, ToolStripButton5.Click

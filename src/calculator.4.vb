@@ -20,7 +20,7 @@ Partial Public Class calculator
                 My.Settings.val1 = 0
                 My.Settings.val2 = 0
             Else
-                My.Settings.val1 = TextBox1.Text
+                My.Settings.val1 = Val(TextBox1.Text)
             End If
             If My.Settings.eq Then
                 If Not TextBox3.Text = "MATH ERROR" Then
@@ -34,7 +34,7 @@ Partial Public Class calculator
                 TextBox1.Text = TextBox3.Text
                 TextBox2.Text = ""
                 TextBox3.Text = ""
-                My.Settings.val1 = Val(TextBox3.Text)
+                My.Settings.val1 = Val(TextBox1.Text)
                 My.Settings.val2 = 0
                 sym.Text = ""
             End If
@@ -113,7 +113,7 @@ Partial Public Class calculator
                 My.Settings.val1 = 0
                 My.Settings.val2 = 0
             Else
-                My.Settings.val1 = TextBox1.Text
+                My.Settings.val1 = Val(TextBox1.Text)
             End If
             If My.Settings.eq Then
                 If Not TextBox3.Text = "MATH ERROR" Then
@@ -127,13 +127,12 @@ Partial Public Class calculator
                 TextBox1.Text = TextBox3.Text
                 TextBox2.Text = ""
                 TextBox3.Text = ""
-                My.Settings.val1 = Val(TextBox3.Text)
+                My.Settings.val1 = Val(TextBox1.Text)
                 My.Settings.val2 = 0
                 sym.Text = ""
             End If
-            ' The pending operation is folded only when the second operand is neither empty nor
-            ' exactly "0".
-            If My.Settings.lbl2 = True And Not TextBox2.Text = "0" And Not TextBox2.Text = "" Then
+            ' The pending operation is folded only when the second operand is not empty.
+            If My.Settings.lbl2 = True And Not TextBox2.Text = "" Then
                 My.Settings.val1 = Val(TextBox1.Text)
                 My.Settings.val2 = Val(TextBox2.Text)
                 result = My.Settings.val1
@@ -285,9 +284,9 @@ Partial Public Class calculator
             Catch ex As Exception
                 MsgBox("Unexpected error" + vbNewLine + ex.ToString + vbNewLine + "Please send that code to feedback@mail.example" + vbNewLine + "Thank you.", MsgBoxStyle.Critical)
             End Try
-            ' When both operand texts are exactly "0" the result box shows "0" whatever the
-            ' operator was, and this runs after the division check.
-            If TextBox2.Text = "0" And TextBox1.Text = "0" Then
+            ' When both operand texts are exactly "0" the result box shows "0", except after a
+            ' division, which has shown its error.
+            If TextBox2.Text = "0" And TextBox1.Text = "0" And Not sym.Text = "/" Then
                 TextBox3.Text = "0"
             End If
             ' Input returns to the first operand, and eq marks that a result is showing. The next
@@ -331,28 +330,28 @@ Partial Public Class calculator
                 End If
                 TextBox2.Text = "0"
             End If
-            My.Settings.val2 = TextBox2.Text
-            My.Settings.val1 = TextBox1.Text
+            My.Settings.val2 = Convert.ToInt64(TextBox2.Text, 2)
+            My.Settings.val1 = Convert.ToInt64(TextBox1.Text, 2)
             Try
                 If sym.Text = "+" Then
-                    TextBox3.Text = (My.Settings.val1 + My.Settings.val2)
+                    TextBox3.Text = Convert.ToString(CLng(My.Settings.val1 + My.Settings.val2), 2)
                 End If
                 If sym.Text = "-" Then
-                    TextBox3.Text = (My.Settings.val1 - My.Settings.val2)
+                    TextBox3.Text = Convert.ToString(CLng(My.Settings.val1 - My.Settings.val2), 2)
                 End If
                 If sym.Text = "x" Then
-                    TextBox3.Text = (My.Settings.val1 * My.Settings.val2)
+                    TextBox3.Text = Convert.ToString(CLng(My.Settings.val1 * My.Settings.val2), 2)
                 End If
                 If sym.Text = "/" And My.Settings.val2 = "0" Then
                     MsgBox("Cannot divide by zero!", MsgBoxStyle.Critical)
                     TextBox3.Text = "MATH ERROR"
                 ElseIf sym.Text = "/" And Not My.Settings.val2 = "0" Then
-                    TextBox3.Text = (My.Settings.val1 / My.Settings.val2)
+                    TextBox3.Text = Convert.ToString(CLng(My.Settings.val1) \ CLng(My.Settings.val2), 2)
                 End If
             Catch ex As Exception
                 MsgBox("Unexpected error" + vbNewLine + ex.ToString + vbNewLine + "Please send that code to feedback@mail.example" + vbNewLine + "Thank you.", MsgBoxStyle.Critical)
             End Try
-            If TextBox2.Text = "0" And TextBox1.Text = "0" Then
+            If TextBox2.Text = "0" And TextBox1.Text = "0" And Not sym.Text = "/" Then
                 TextBox3.Text = "0"
             End If
             My.Settings.lbl1 = True

@@ -178,7 +178,7 @@ Partial Public Class calculator
             Try
                 My.Computer.Registry.ClassesRoot.CreateSubKey(".vbtlog").SetValue("", "vbtlogfile")
                 My.Computer.Registry.ClassesRoot.CreateSubKey("vbtlogfile").SetValue("", "ZalvaTix log file")
-                My.Computer.Registry.ClassesRoot.CreateSubKey("vbtlogfile\Shell\Open\command").SetValue("", Application.ExecutablePath & " %1")
+                My.Computer.Registry.ClassesRoot.CreateSubKey("vbtlogfile\Shell\Open\command").SetValue("", """" & Application.ExecutablePath & """ ""%1""")
                 ' The icon path points at the file written on first run below. Until that
                 ' first-run block has run, the icon entry refers to a file that is not there yet.
                 My.Computer.Registry.ClassesRoot.CreateSubKey("vbtlogfile\DefaultIcon").SetValue("", "C:\TEMP\d.ico")
@@ -192,8 +192,8 @@ Partial Public Class calculator
         If Not cmdLine = String.Empty Then
             ' All double quotes are removed, so a quoted path with spaces opens as a plain path.
             Dim Opn As String = cmdLine.Replace("""", "")
-            Dim open As StreamReader = New StreamReader(Opn)
             Try
+                Dim open As StreamReader = New StreamReader(Opn)
                 TextBox4.Text = open.ReadToEnd()
                 open.Close()
                 ' The log is shown and its text copied into log before addentry runs. This way the
@@ -324,7 +324,7 @@ Partial Public Class calculator
                     Call doeight()
                 ElseIf e.KeyValue = Keys.NumPad9 And type = "dec" Then
                     Call donine()
-                ElseIf e.KeyValue = Keys.Oemcomma And type = "dec" Then
+                ElseIf (e.KeyValue = Keys.Oemcomma Or e.KeyValue = Keys.Decimal) And type = "dec" Then
                     Call docomma()
                 End If
             End If
@@ -385,7 +385,7 @@ Partial Public Class calculator
     End Sub
     Private Sub CopyAllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyAllToolStripMenuItem.Click, CopyAllToolStripMenuItem1.Click
         Clipboard.Clear()
-        Clipboard.SetText(TextBox4.Text)
+        If Not TextBox4.Text = "" Then Clipboard.SetText(TextBox4.Text)
     End Sub
     Private Sub shlog()
         ' res picks between the two window heights, 388 and 570. This routine only sets the height

@@ -29,6 +29,22 @@ Public Class ArithmeticTests
                 Click(c.Button2, c.Button12, c.Button14)
                 Assert.Equal("7", c.TextBox1.Text)
                 Assert.Equal("2,5 + 1 = 3,5" & vbNewLine & "3,5 x 2 = 7" & vbNewLine, c.TextBox4.Text)
+                Click(c.Button13, c.Button10, c.Button16)
+                Assert.Equal("7", c.TextBox1.Text)
+                Assert.Equal("", c.TextBox2.Text)
+                Assert.EndsWith("7 + 0 = 7" & vbNewLine, c.TextBox4.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub OperatorsOnAnEmptyFirstOperandStartFromZero()
+        Run(Sub()
+                Dim c = Calc()
+                For Each op In {c.Button14, c.Button15, c.Button16}
+                    Click(c.Button18, op)
+                    Assert.Equal("0", c.TextBox1.Text)
+                    Assert.Equal(op.Text, c.sym.Text)
+                Next
             End Sub)
     End Sub
 

@@ -29,6 +29,8 @@ Public Class LogTests
                 Assert.Equal("1 + 1 = 2" & vbNewLine, IO.File.ReadAllText(File))
                 c.ClearLog.PerformClick()
                 Assert.Equal("", c.TextBox4.Text)
+                c.CopyAllToolStripMenuItem.PerformClick()
+                Assert.Equal("", Clipboard.GetText())
                 c.OpenFileDialog1.FileName = File
                 Answer(Sub() c.LoadLogToolStripMenuItem.PerformClick(), Press("Open"))
                 Assert.Equal("1 + 1 = 2" & vbNewLine, c.TextBox4.Text)
@@ -55,6 +57,16 @@ Public Class LogTests
     End Sub
 
     <Fact>
+    Sub AStartWithAMissingLogFileSaysSoAndGoesOn()
+        Dim start As New ProcessStartInfo("mono", """" & GetType(calculator).Assembly.Location & """ """ & File & ".missing""") With {.UseShellExecute = False}
+        Using p = Process.Start(start)
+            Dim ended As Boolean = p.WaitForExit(5000)
+            If Not ended Then p.Kill()
+            Assert.False(ended)
+        End Using
+    End Sub
+
+    <Fact>
     Sub ClosingAsksToSaveAnUnsavedLogOnly()
         Run(Sub()
                 IO.File.Delete(File)
@@ -62,7 +74,7 @@ Public Class LogTests
                 ZalvaTix.My.MySettings.Default.SaveLog = True
                 Click(c.Button3, c.Button13, c.Button3, c.Button12)
                 c.SaveFileDialog1.FileName = File
-                Dim said = Answer(Sub() c.ExitToolStripMenuItem.PerformClick(), Press("Yes"), Press("Save"))
+                Dim said = Answer(Sub() c.ExitToolStripMenuItem2.PerformClick(), Press("Yes"), Press("Save"))
                 Assert.StartsWith("The log is not saved.", said(0))
                 Assert.True(c.IsDisposed)
                 Assert.Equal("3 + 3 = 6" & vbNewLine, IO.File.ReadAllText(File))

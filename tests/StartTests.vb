@@ -52,7 +52,7 @@ Public Class StartTests
                 Calc(shell:=True)
                 Dim root = Microsoft.Win32.Registry.ClassesRoot
                 Assert.Equal("vbtlogfile", root.OpenSubKey(".vbtlog").GetValue(""))
-                Assert.EndsWith(".exe %1", CStr(root.OpenSubKey("vbtlogfile\Shell\Open\command").GetValue("")))
+                Assert.Equal("""" & Application.ExecutablePath & """ ""%1""", root.OpenSubKey("vbtlogfile\Shell\Open\command").GetValue(""))
             End Sub)
     End Sub
 

@@ -18,9 +18,15 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>
+    ''' A run that the program ends before xunit returns (End exits with 0) fails.
+    ''' </summary>
     Function Main() As Integer
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Return AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(dir, "xunit.console.exe"), {IO.Path.Combine(dir, "ZalvaTix.Tests.exe")})
+        Dim finished As Boolean = False
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not finished Then Environment.FailFast("the tests ended before their run did")
+        Main = AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(dir, "xunit.console.exe"), {IO.Path.Combine(dir, "ZalvaTix.Tests.exe")})
+        finished = True
     End Function
 
     ''' <summary>
