@@ -17,8 +17,8 @@ Partial Public Class calculator
     Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripDropDownButton7 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents StandartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ScientificToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StandardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripDropDownButton8 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents OpenNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -166,15 +166,15 @@ Partial Public Class calculator
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator15 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripDropDownButton7 = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.StandardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScientificToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StandartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FtyftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MinusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator()
@@ -185,8 +185,8 @@ Partial Public Class calculator
         Me.ClearToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton6 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.XToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.XToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PowerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SquareRootToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator26 = New System.Windows.Forms.ToolStripSeparator()
         Me.DeleteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton5 = New System.Windows.Forms.ToolStripDropDownButton()
@@ -324,19 +324,19 @@ Partial Public Class calculator
         '
         'ToolStripDropDownButton7
         '
-        Me.ToolStripDropDownButton7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ScientificToolStripMenuItem, Me.StandartToolStripMenuItem})
+        Me.ToolStripDropDownButton7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StandardToolStripMenuItem, Me.ScientificToolStripMenuItem})
         Me.ToolStripDropDownButton7.Name = "ToolStripDropDownButton7"
         Me.ToolStripDropDownButton7.Text = "Mode"
+        '
+        'StandardToolStripMenuItem
+        '
+        Me.StandardToolStripMenuItem.Name = "StandardToolStripMenuItem"
+        Me.StandardToolStripMenuItem.Text = "Standard"
         '
         'ScientificToolStripMenuItem
         '
         Me.ScientificToolStripMenuItem.Name = "ScientificToolStripMenuItem"
-        Me.ScientificToolStripMenuItem.Text = "Standard"
-        '
-        'StandartToolStripMenuItem
-        '
-        Me.StandartToolStripMenuItem.Name = "StandartToolStripMenuItem"
-        Me.StandartToolStripMenuItem.Text = "Scientific"
+        Me.ScientificToolStripMenuItem.Text = "Scientific"
         '
         'ToolStripButton3
         '
@@ -358,7 +358,7 @@ Partial Public Class calculator
         '
         'ToolStripDropDownButton1
         '
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.FtyftToolStripMenuItem, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem6, Me.ToolStripMenuItem14, Me.ToolStripSeparator18, Me.ToolStripMenuItem15, Me.ToolStripSeparator19, Me.ClearToolStripMenuItem5, Me.ClearAllToolStripMenuItem1})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.MinusToolStripMenuItem, Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem6, Me.ToolStripMenuItem14, Me.ToolStripSeparator18, Me.ToolStripMenuItem15, Me.ToolStripSeparator19, Me.ClearToolStripMenuItem5, Me.ClearAllToolStripMenuItem1})
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
         Me.ToolStripDropDownButton1.Text = "Operators"
         '
@@ -367,10 +367,10 @@ Partial Public Class calculator
         Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
         Me.ToolStripMenuItem10.Text = "+"
         '
-        'FtyftToolStripMenuItem
+        'MinusToolStripMenuItem
         '
-        Me.FtyftToolStripMenuItem.Name = "FtyftToolStripMenuItem"
-        Me.FtyftToolStripMenuItem.Text = "-"
+        Me.MinusToolStripMenuItem.Name = "MinusToolStripMenuItem"
+        Me.MinusToolStripMenuItem.Text = "-"
         '
         'ToolStripMenuItem11
         '
@@ -416,19 +416,19 @@ Partial Public Class calculator
         '
         'ToolStripDropDownButton6
         '
-        Me.ToolStripDropDownButton6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.XToolStripMenuItem, Me.XToolStripMenuItem1, Me.ToolStripSeparator26, Me.DeleteToolStripMenuItem1})
+        Me.ToolStripDropDownButton6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PowerToolStripMenuItem, Me.SquareRootToolStripMenuItem, Me.ToolStripSeparator26, Me.DeleteToolStripMenuItem1})
         Me.ToolStripDropDownButton6.Name = "ToolStripDropDownButton6"
         Me.ToolStripDropDownButton6.Text = "Functions"
         '
-        'XToolStripMenuItem
+        'PowerToolStripMenuItem
         '
-        Me.XToolStripMenuItem.Name = "XToolStripMenuItem"
-        Me.XToolStripMenuItem.Text = "x^y"
+        Me.PowerToolStripMenuItem.Name = "PowerToolStripMenuItem"
+        Me.PowerToolStripMenuItem.Text = "x^y"
         '
-        'XToolStripMenuItem1
+        'SquareRootToolStripMenuItem
         '
-        Me.XToolStripMenuItem1.Name = "XToolStripMenuItem1"
-        Me.XToolStripMenuItem1.Text = "√"
+        Me.SquareRootToolStripMenuItem.Name = "SquareRootToolStripMenuItem"
+        Me.SquareRootToolStripMenuItem.Text = "√"
         '
         'ToolStripSeparator26
         '

@@ -3,7 +3,7 @@ Partial Class calculator
 
     Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FtyftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
@@ -44,8 +44,8 @@ Partial Class calculator
     Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripDropDownButton6 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents XToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SquareRootToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
 End Class

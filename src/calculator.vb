@@ -17,8 +17,8 @@ Partial Public Class calculator
         RecentToolStripMenuItem.Text = "Recent"
         ToolStripButton2.Text = "Save"
         ToolStripDropDownButton7.Text = "Mode"
-        ScientificToolStripMenuItem.Text = "Standard"
-        StandartToolStripMenuItem.Text = "Scientific"
+        StandardToolStripMenuItem.Text = "Standard"
+        ScientificToolStripMenuItem.Text = "Scientific"
         ToolStripButton3.Text = "Options"
         Options.Text = "Options"
         Options.CheckBox1.Text = "Enable Keyboard Shortcuts"
@@ -93,8 +93,8 @@ Partial Public Class calculator
         RecentToolStripMenuItem.Text = "Tidligere"
         ToolStripButton2.Text = "Lagre"
         ToolStripDropDownButton7.Text = "Modus"
-        ScientificToolStripMenuItem.Text = "Standard"
-        StandartToolStripMenuItem.Text = "Vitenskapelig"
+        StandardToolStripMenuItem.Text = "Standard"
+        ScientificToolStripMenuItem.Text = "Vitenskapelig"
         ToolStripButton3.Text = "Instillinger"
         Options.Text = "Instillinger"
         Options.CheckBox1.Text = "Aktiver hurtigtaster"
@@ -560,14 +560,13 @@ Partial Public Class calculator
         B2D.Show()
     End Sub
     ''' <summary>
-    ''' ScientificToolStripMenuItem reads "Standard" and hides the scientific groups;
-    ''' StandartToolStripMenuItem reads "Scientific" and shows them again.
+    ''' Standard hides the trigonometry and function groups; Scientific shows them again.
     ''' </summary>
-    Private Sub ScientificToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ScientificToolStripMenuItem.Click
+    Private Sub StandardToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StandardToolStripMenuItem.Click
         GroupBox3.Visible = False
         GroupBox4.Visible = False
     End Sub
-    Private Sub StandartToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StandartToolStripMenuItem.Click
+    Private Sub ScientificToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ScientificToolStripMenuItem.Click
         GroupBox3.Visible = True
         GroupBox4.Visible = True
     End Sub
