@@ -39,34 +39,34 @@ Partial Public Class calculator
         Else
             EmptyToolStripMenuItem4.Visible = False
         End If
-        ' Only the exact heights 388 and 570 change res; any other height leaves it as it was.
+        ' Only the exact heights 388 and 570 change logshown; any other height leaves it as it was.
         ' Both values must match the heights set by the show/hide handlers.
         If Me.Height = 388 Then
-            res = False
+            logshown = False
         ElseIf Me.Height = 570 Then
-            res = True
+            logshown = True
         End If
     End Sub
 
     ''' <summary>
-    ''' res is not flipped here; the timer reads it back from the new height, so the toggle depends
-    ''' on TmrLog running between clicks.
+    ''' logshown is not flipped here; the timer reads it back from the new height, so the toggle
+    ''' depends on TmrLog running between clicks.
     ''' </summary>
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        If res = True Then
+        If logshown = True Then
             Me.Height = 388
 
-        ElseIf res = False Then
+        ElseIf logshown = False Then
             Me.Height = 570
 
         End If
     End Sub
 #End Region
     Private Sub ShowHideLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHideLogToolStripMenuItem.Click
-        If res = True Then
+        If logshown = True Then
             Me.Height = 388
 
-        ElseIf res = False Then
+        ElseIf logshown = False Then
             Me.Height = 570
 
         End If
@@ -299,7 +299,7 @@ Partial Public Class calculator
 
                 ' The left operand is kept as text before TextBox1 is overwritten with the answer,
                 ' because the log line needs both.
-                result = CStr(My.Settings.val1)
+                firstOperand = CStr(My.Settings.val1)
 
 
                 If sym.Text = "+" Then
@@ -331,12 +331,12 @@ Partial Public Class calculator
                 ' A negative second operand is logged in parentheses, for example 5 - (-3) = 8.
                 If Val(TextBox2.Text) < 0 Then
                     With TextBox4
-                        .Text = .Text & result & " " & sym.Text & " (" _
+                        .Text = .Text & firstOperand & " " & sym.Text & " (" _
                         & TextBox2.Text & ") = " & TextBox1.Text & vbNewLine
                     End With
                 Else
                     With TextBox4
-                        .Text = .Text & result & " " & sym.Text & " " _
+                        .Text = .Text & firstOperand & " " & sym.Text & " " _
                         & TextBox2.Text & " = " & TextBox1.Text & vbNewLine
                     End With
                 End If
@@ -413,7 +413,7 @@ Partial Public Class calculator
 
                 My.Settings.val2 = Convert.ToInt64(TextBox2.Text, 2)
 
-                result = CStr(My.Settings.val1)
+                firstOperand = CStr(My.Settings.val1)
 
                 If sym.Text = "+" Then
 
@@ -532,7 +532,7 @@ Partial Public Class calculator
 
                 My.Settings.val2 = Val(TextBox2.Text)
 
-                result = CStr(My.Settings.val1)
+                firstOperand = CStr(My.Settings.val1)
 
                 If sym.Text = "+" Then
 
@@ -559,12 +559,12 @@ Partial Public Class calculator
 
                 If Val(TextBox2.Text) < 0 Then
                     With TextBox4
-                        .Text = .Text & result & " " & sym.Text & " (" _
+                        .Text = .Text & firstOperand & " " & sym.Text & " (" _
                         & TextBox2.Text & ") = " & TextBox1.Text & vbNewLine
                     End With
                 Else
                     With TextBox4
-                        .Text = .Text & result & " " & sym.Text & " " _
+                        .Text = .Text & firstOperand & " " & sym.Text & " " _
                         & TextBox2.Text & " = " & TextBox1.Text & vbNewLine
                     End With
                 End If

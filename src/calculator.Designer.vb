@@ -37,8 +37,8 @@ Partial Public Class calculator
     ''' calculator form is created.
     ''' </summary>
     Dim val3 As Double = 0
-    Dim res As Boolean = False
-    Dim result As String = ""
+    Dim logshown As Boolean = False
+    Dim firstOperand As String = ""
     ''' <summary>
     ''' Unlike the fields around it, log has no initializer, so it is Nothing until first assigned.
     ''' Any code that reads its Length or calls a method on it must allow for that. The &amp;

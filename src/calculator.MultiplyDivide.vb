@@ -44,7 +44,7 @@ Partial Public Class calculator
                 ' The first operand is kept here before TextBox1 is overwritten, so the history
                 ' line shows the left side as it was. For 6 + 4 followed by x it appends "6 + 4 =
                 ' 10" and TextBox1 becomes 10.
-                result = My.Settings.val1
+                firstOperand = My.Settings.val1
                 If sym.Text = "+" Then
                     TextBox1.Text = Val(My.Settings.val1 + My.Settings.val2)
                 ElseIf sym.Text = "-" Then
@@ -62,9 +62,9 @@ Partial Public Class calculator
                 ' Negative second operands are put in brackets in the history, so 5 - -3 is logged
                 ' as "5 - (-3) = 8".
                 If Val(TextBox2.Text) < 0 Then
-                    TextBox4.Text = TextBox4.Text + result + " " + sym.Text + " (" + TextBox2.Text + ") = " + TextBox1.Text + vbNewLine
+                    TextBox4.Text = TextBox4.Text + firstOperand + " " + sym.Text + " (" + TextBox2.Text + ") = " + TextBox1.Text + vbNewLine
                 Else
-                    TextBox4.Text = TextBox4.Text + result + " " + sym.Text + " " + TextBox2.Text + " = " + TextBox1.Text + vbNewLine
+                    TextBox4.Text = TextBox4.Text + firstOperand + " " + sym.Text + " " + TextBox2.Text + " = " + TextBox1.Text + vbNewLine
                 End If
                 ' saved is cleared every time a history line is added.
                 saved = False
@@ -135,7 +135,7 @@ Partial Public Class calculator
             If My.Settings.lbl2 = True And Not TextBox2.Text = "" Then
                 My.Settings.val1 = Val(TextBox1.Text)
                 My.Settings.val2 = Val(TextBox2.Text)
-                result = My.Settings.val1
+                firstOperand = My.Settings.val1
                 If sym.Text = "+" Then
                     TextBox1.Text = Val(My.Settings.val1 + My.Settings.val2)
                 ElseIf sym.Text = "-" Then
@@ -149,9 +149,9 @@ Partial Public Class calculator
                     Exit Sub
                 End If
                 If Val(TextBox2.Text) < 0 Then
-                    TextBox4.Text = TextBox4.Text + result + " " + sym.Text + " (" + TextBox2.Text + ") = " + TextBox1.Text + vbNewLine
+                    TextBox4.Text = TextBox4.Text + firstOperand + " " + sym.Text + " (" + TextBox2.Text + ") = " + TextBox1.Text + vbNewLine
                 Else
-                    TextBox4.Text = TextBox4.Text + result + " " + sym.Text + " " + TextBox2.Text + " = " + TextBox1.Text + vbNewLine
+                    TextBox4.Text = TextBox4.Text + firstOperand + " " + sym.Text + " " + TextBox2.Text + " = " + TextBox1.Text + vbNewLine
                 End If
                 saved = False
                 My.Settings.val1 = Val(TextBox1.Text)

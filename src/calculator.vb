@@ -388,11 +388,11 @@ Partial Public Class calculator
         If Not TextBox4.Text = "" Then Clipboard.SetText(TextBox4.Text)
     End Sub
     Private Sub shlog()
-        ' res picks between the two window heights, 388 and 570. This routine only sets the height
-        ' and does not flip res itself.
-        If res = True Then
+        ' logshown picks between the two window heights, 388 and 570. This routine only sets the
+        ' height and does not flip logshown itself.
+        If logshown = True Then
             Height = 388
-        ElseIf res = False Then
+        ElseIf logshown = False Then
             Height = 570
         End If
     End Sub
