@@ -57,7 +57,6 @@ Public Class B2D
                 'DEC 2 BIN
                 If TextBox1.Text <> "" Then
                     Dim s As New StringBuilder
-                    Dim strOutput As String = Nothing
                     ' Each character becomes one byte, e.g. "A" gives 65 and then "01000001".
                     ' Characters outside ASCII encode as "?".
                     For Each Dig As Byte In System.Text.Encoding.ASCII.GetBytes(TextBox1.Text)
@@ -69,8 +68,7 @@ Public Class B2D
 
                     ' Drops the final space. The text is never empty here, so s holds at least 9
                     ' characters.
-                    strOutput = s.ToString.Substring(0, s.ToString.Length - 1)
-                    TextBox2.Text = strOutput
+                    TextBox2.Text = s.ToString.Substring(0, s.ToString.Length - 1)
                 End If
             End If
         ElseIf ComboBox1.SelectedIndex = 1 Then
